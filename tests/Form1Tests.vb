@@ -12,14 +12,41 @@ Public Class Form1Tests
         main.TextBox2.BackColor = Color.Yellow
         main.TextBox3.BackColor = Color.Orange
         main.TextBox7.BackColor = Color.Navy
-        main.Button1.PerformClick()
-        Dim note As Sticky_Notes = Application.OpenForms.OfType(Of Sticky_Notes)().Last()
+        Dim note As Sticky_Notes = OpenNote()
+        Assert.True(note.Visible)
         Assert.Equal("Shopping", note.ToolStripLabel1.Text)
         Assert.Equal("milk" & vbCrLf & "bread", note.StickyRichText.Text)
         Assert.True(note.TopMost)
         Assert.Equal(Color.Yellow, note.StickyRichText.BackColor)
         Assert.Equal(Color.Orange, note.ToolStrip1.BackColor)
         Assert.Equal(Color.Navy, note.ToolStripLabel1.ForeColor)
-        note.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SwatchClickSetsAndKeepsColourOnOkAndLeavesItOnCancel()
+        Dim main As Form1 = Global.WindowsApplication1.My.Forms.Form1
+        main.Show()
+        Dim swatches As TextBox() = {main.TextBox2, main.TextBox3, main.TextBox7}
+        Dim colours As Color() = {Color.Teal, Color.Olive, Color.Maroon}
+        For i As Integer = 0 To 2
+            Dim swatch As TextBox = swatches(i)
+            main.ColorDialog1.Color = colours(i)
+            Answer(Sub() Raise(swatch, "OnClick", EventArgs.Empty), Result(DialogResult.OK))
+            Assert.Equal(colours(i), swatch.BackColor)
+            main.ColorDialog1.Color = Color.Pink
+            Answer(Sub() Raise(swatch, "OnClick", EventArgs.Empty), Result(DialogResult.Cancel))
+            Assert.Equal(colours(i), swatch.BackColor)
+        Next
+        Dim settings As Global.WindowsApplication1.My.MySettings = Global.WindowsApplication1.My.MySettings.Default
+        Assert.Equal(colours, {settings.StickyNoteBackColor, settings.StickynoteTitleBackColor, settings.StickyNoteTitleColor})
+    End Sub
+
+    <Fact>
+    Public Sub TopMostChoiceIsKeptInSettings()
+        Dim main As Form1 = Global.WindowsApplication1.My.Forms.Form1
+        For Each value As Boolean In {False, True}
+            main.StickCheckBox3.Checked = value
+            Assert.Equal(value, Global.WindowsApplication1.My.MySettings.Default.StickNotesTopMost)
+        Next
     End Sub
 End Class
