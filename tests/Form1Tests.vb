@@ -44,6 +44,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub TopMostChoiceIsKeptInSettings()
         Dim main As Form1 = Global.WindowsApplication1.My.Forms.Form1
+        main.Show()
         For Each value As Boolean In {False, True}
             main.StickCheckBox3.Checked = value
             Assert.Equal(value, Global.WindowsApplication1.My.MySettings.Default.StickNotesTopMost)

@@ -152,6 +152,7 @@ Public Class StickyNotesTests
         note.StickyRichText.Text = "other"
         Answer(AddressOf note.LoadNotetxtToolStripMenuItem.PerformClick, Pick(path, "Open"))
         Assert.Equal("saved", note.StickyRichText.Text)
+        IO.File.Delete(path)
     End Sub
 
     <Fact>
@@ -164,5 +165,6 @@ Public Class StickyNotesTests
         IO.File.WriteAllText(path, "file")
         Answer(AddressOf note.LoadNotetxtToolStripMenuItem.PerformClick, Pick(path, "Cancel"))
         Assert.Equal("kept", note.StickyRichText.Text)
+        IO.File.Delete(path)
     End Sub
 End Class
