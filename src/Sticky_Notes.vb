@@ -134,14 +134,16 @@ Public Class Sticky_Notes
     End Sub
 
     Private Sub ChangeFontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontToolStripMenuItem.Click
-        FontDialog1.ShowDialog()
-        StickyRichText.Font = FontDialog1.Font
+        If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            StickyRichText.Font = FontDialog1.Font
+        End If
 
     End Sub
 
     Private Sub ChangeFontColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontColorToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        StickyRichText.ForeColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            StickyRichText.ForeColor = ColorDialog1.Color
+        End If
 
     End Sub
     Private Sub BoldToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -179,8 +181,9 @@ Public Class Sticky_Notes
     End Sub
 
     Private Sub TitleColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleColorToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        ToolStripLabel1.ForeColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ToolStripLabel1.ForeColor = ColorDialog1.Color
+        End If
 
     End Sub
 
@@ -199,13 +202,15 @@ Public Class Sticky_Notes
     End Sub
 
     Private Sub NoteBackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoteBackColorToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        StickyRichText.BackColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            StickyRichText.BackColor = ColorDialog1.Color
+        End If
     End Sub
 
     Private Sub TitleBackColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleBackColorToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        ToolStrip1.BackColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ToolStrip1.BackColor = ColorDialog1.Color
+        End If
 
     End Sub
 

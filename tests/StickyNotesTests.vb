@@ -116,6 +116,12 @@ Public Class StickyNotesTests
         note.ColorDialog1.Color = Color.Green
         Answer(AddressOf note.ChangeFontColorToolStripMenuItem.PerformClick, Result(DialogResult.OK))
         Assert.Equal(Color.Green, note.StickyRichText.ForeColor)
+        note.FontDialog1.Font = New Font(FontFamily.GenericSerif, 8)
+        Answer(AddressOf note.ChangeFontToolStripMenuItem.PerformClick, Result(DialogResult.Cancel))
+        Assert.Equal(font, note.StickyRichText.Font)
+        note.ColorDialog1.Color = Color.Pink
+        Answer(AddressOf note.ChangeFontColorToolStripMenuItem.PerformClick, Result(DialogResult.Cancel))
+        Assert.Equal(Color.Green, note.StickyRichText.ForeColor)
     End Sub
 
     <Fact>
@@ -128,6 +134,9 @@ Public Class StickyNotesTests
         note.ColorDialog1.Color = Color.Purple
         Answer(AddressOf note.TitleColorToolStripMenuItem.PerformClick, Result(DialogResult.OK))
         Assert.Equal(Color.Purple, note.ToolStripLabel1.ForeColor)
+        note.ColorDialog1.Color = Color.Pink
+        Answer(AddressOf note.TitleColorToolStripMenuItem.PerformClick, Result(DialogResult.Cancel))
+        Assert.Equal(Color.Purple, note.ToolStripLabel1.ForeColor)
     End Sub
 
     <Fact>
@@ -138,6 +147,11 @@ Public Class StickyNotesTests
         Assert.Equal(Color.Khaki, note.StickyRichText.BackColor)
         note.ColorDialog1.Color = Color.Salmon
         Answer(AddressOf note.TitleBackColorToolStripMenuItem.PerformClick, Result(DialogResult.OK))
+        Assert.Equal(Color.Salmon, note.ToolStrip1.BackColor)
+        note.ColorDialog1.Color = Color.Black
+        Answer(AddressOf note.NoteBackColorToolStripMenuItem.PerformClick, Result(DialogResult.Cancel))
+        Answer(AddressOf note.TitleBackColorToolStripMenuItem.PerformClick, Result(DialogResult.Cancel))
+        Assert.Equal(Color.Khaki, note.StickyRichText.BackColor)
         Assert.Equal(Color.Salmon, note.ToolStrip1.BackColor)
     End Sub
 
@@ -167,4 +181,5 @@ Public Class StickyNotesTests
         Assert.Equal("kept", note.StickyRichText.Text)
         IO.File.Delete(path)
     End Sub
+
 End Class
