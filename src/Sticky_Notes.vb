@@ -223,12 +223,14 @@ Public Class Sticky_Notes
         file.Filter = "Text Files (*.txt)|*.txt"
         file.Title = "Open Text"
         file.CheckPathExists = True
-        file.ShowDialog(Me)
-        On Error Resume Next
-        Dim sr As System.IO.StreamReader = New System.IO.StreamReader(file.FileName)
-        On Error Resume Next
-        StickyRichText.Text = sr.ReadToEnd()
-        sr.Close()
+        If file.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
+        Try
+            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(file.FileName)
+            StickyRichText.Text = sr.ReadToEnd()
+            sr.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, file.Title)
+        End Try
     End Sub
 
     ''' <summary>
@@ -283,10 +285,11 @@ Public Class Sticky_Notes
         file.Filter = "Text Files (*.txt)|*.txt"
         file.Title = "Save Text"
         file.CheckPathExists = True
-        file.ShowDialog(Me)
+        If file.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
             My.Computer.FileSystem.WriteAllText(file.FileName, StickyRichText.Text, False)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, file.Title)
         End Try
     End Sub
 End Class

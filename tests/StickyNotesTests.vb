@@ -182,4 +182,10 @@ Public Class StickyNotesTests
         IO.File.Delete(path)
     End Sub
 
+    <Fact>
+    Public Sub SaveNoteThatCannotBeWrittenSaysSo()
+        Dim note As Sticky_Notes = OpenNote()
+        ' No one, root included, may create a file in /proc; the second answer closes the message.
+        Answer(AddressOf note.SaveNotetxtToolStripMenuItem.PerformClick, Pick("/proc/note.txt", "Save"), Result(DialogResult.OK))
+    End Sub
 End Class
