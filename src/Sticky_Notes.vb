@@ -225,9 +225,9 @@ Public Class Sticky_Notes
         file.CheckPathExists = True
         If file.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
-            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(file.FileName)
-            StickyRichText.Text = sr.ReadToEnd()
-            sr.Close()
+            Using sr As System.IO.StreamReader = New System.IO.StreamReader(file.FileName)
+                StickyRichText.Text = sr.ReadToEnd()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, file.Title)
         End Try
