@@ -31,8 +31,8 @@ Partial Class Sticky_Notes
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
         Me.StickyRichText = New System.Windows.Forms.RichTextBox
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.HeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.HaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewNoteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitNoteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ClearNoteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NoteTopMostToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.YesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -132,24 +132,24 @@ Partial Class Sticky_Notes
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HeToolStripMenuItem, Me.HaToolStripMenuItem, Me.ClearNoteToolStripMenuItem, Me.NoteTopMostToolStripMenuItem, Me.ToolStripSeparator1, Me.CutToolStripMenuItem, Me.FontToolStripMenuItem, Me.ToolStripSeparator5, Me.EditTitleToolStripMenuItem, Me.ToolStripSeparator6, Me.NoteColorToolStripMenuItem, Me.ToolStripSeparator9, Me.SaveNotetxtToolStripMenuItem, Me.LoadNotetxtToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewNoteToolStripMenuItem, Me.ExitNoteToolStripMenuItem, Me.ClearNoteToolStripMenuItem, Me.NoteTopMostToolStripMenuItem, Me.ToolStripSeparator1, Me.CutToolStripMenuItem, Me.FontToolStripMenuItem, Me.ToolStripSeparator5, Me.EditTitleToolStripMenuItem, Me.ToolStripSeparator6, Me.NoteColorToolStripMenuItem, Me.ToolStripSeparator9, Me.SaveNotetxtToolStripMenuItem, Me.LoadNotetxtToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(156, 270)
         '
-        'HeToolStripMenuItem
+        'NewNoteToolStripMenuItem
         '
-        Me.HeToolStripMenuItem.Image = CType(resources.GetObject("HeToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.HeToolStripMenuItem.Name = "HeToolStripMenuItem"
-        Me.HeToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
-        Me.HeToolStripMenuItem.Text = "New Note"
+        Me.NewNoteToolStripMenuItem.Image = CType(resources.GetObject("NewNoteToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.NewNoteToolStripMenuItem.Name = "NewNoteToolStripMenuItem"
+        Me.NewNoteToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.NewNoteToolStripMenuItem.Text = "New Note"
         '
-        'HaToolStripMenuItem
+        'ExitNoteToolStripMenuItem
         '
-        Me.HaToolStripMenuItem.Image = CType(resources.GetObject("HaToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.HaToolStripMenuItem.Name = "HaToolStripMenuItem"
-        Me.HaToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
-        Me.HaToolStripMenuItem.Text = "Exit Note"
+        Me.ExitNoteToolStripMenuItem.Image = CType(resources.GetObject("ExitNoteToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.ExitNoteToolStripMenuItem.Name = "ExitNoteToolStripMenuItem"
+        Me.ExitNoteToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.ExitNoteToolStripMenuItem.Text = "Exit Note"
         '
         'ClearNoteToolStripMenuItem
         '
@@ -376,8 +376,8 @@ Partial Class Sticky_Notes
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
     Friend WithEvents StickyRichText As System.Windows.Forms.RichTextBox
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents HeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewNoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitNoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -84,12 +84,12 @@ Public Class Sticky_Notes
     ''' <summary>
     ''' Same as the toolbar's New Notes button.
     ''' </summary>
-    Private Sub HeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeToolStripMenuItem.Click
+    Private Sub NewNoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewNoteToolStripMenuItem.Click
         Dim note As Sticky_Notes = New Sticky_Notes()
         note.Show()
         note.Focus()
     End Sub
-    Private Sub HaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HaToolStripMenuItem.Click
+    Private Sub ExitNoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitNoteToolStripMenuItem.Click
         ' Hides rather than closes, like the toolbar's Exit button.
         Me.Hide()
     End Sub

@@ -12,7 +12,7 @@ Public Class StickyNotesTests
         note.StickyRichText.BackColor = Color.Red
         main.StickyText.Text = "main text"
         main.StickCheckBox3.Checked = False
-        For Each item As ToolStripItem In {note.ToolStripButton1, note.HeToolStripMenuItem}
+        For Each item As ToolStripItem In {note.ToolStripButton1, note.NewNoteToolStripMenuItem}
             Dim count As Integer = Application.OpenForms.OfType(Of Sticky_Notes)().Count()
             item.PerformClick()
             Assert.Equal(count + 1, Application.OpenForms.OfType(Of Sticky_Notes)().Count())
@@ -36,7 +36,7 @@ Public Class StickyNotesTests
     Public Sub ExitNoteHidesTheNoteAndKeepsIt()
         Dim note As Sticky_Notes = OpenNote()
         note.StickyRichText.Text = "kept"
-        For Each item As ToolStripItem In {note.ToolStripButton3, note.HaToolStripMenuItem}
+        For Each item As ToolStripItem In {note.ToolStripButton3, note.ExitNoteToolStripMenuItem}
             note.Show()
             item.PerformClick()
             Assert.False(note.Visible)
