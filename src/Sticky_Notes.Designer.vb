@@ -38,11 +38,11 @@ Partial Class Sticky_Notes
         Me.YesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.CutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -132,7 +132,7 @@ Partial Class Sticky_Notes
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewNoteToolStripMenuItem, Me.ExitNoteToolStripMenuItem, Me.ClearNoteToolStripMenuItem, Me.NoteTopMostToolStripMenuItem, Me.ToolStripSeparator1, Me.CutToolStripMenuItem, Me.FontToolStripMenuItem, Me.ToolStripSeparator5, Me.EditTitleToolStripMenuItem, Me.ToolStripSeparator6, Me.NoteColorToolStripMenuItem, Me.ToolStripSeparator9, Me.SaveNotetxtToolStripMenuItem, Me.LoadNotetxtToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewNoteToolStripMenuItem, Me.ExitNoteToolStripMenuItem, Me.ClearNoteToolStripMenuItem, Me.NoteTopMostToolStripMenuItem, Me.ToolStripSeparator1, Me.EditToolStripMenuItem, Me.FontToolStripMenuItem, Me.ToolStripSeparator5, Me.EditTitleToolStripMenuItem, Me.ToolStripSeparator6, Me.NoteColorToolStripMenuItem, Me.ToolStripSeparator9, Me.SaveNotetxtToolStripMenuItem, Me.LoadNotetxtToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(156, 270)
@@ -182,12 +182,12 @@ Partial Class Sticky_Notes
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(173, 6)
         '
-        'CutToolStripMenuItem
+        'EditToolStripMenuItem
         '
-        Me.CutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ToolStripSeparator2, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.SelectAllToolStripMenuItem, Me.ToolStripSeparator3, Me.DateToolStripMenuItem, Me.TimeToolStripMenuItem, Me.DateTimeToolStripMenuItem})
-        Me.CutToolStripMenuItem.Name = "CutToolStripMenuItem"
-        Me.CutToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
-        Me.CutToolStripMenuItem.Text = "Edit"
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ToolStripSeparator2, Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.SelectAllToolStripMenuItem, Me.ToolStripSeparator3, Me.DateToolStripMenuItem, Me.TimeToolStripMenuItem, Me.DateTimeToolStripMenuItem})
+        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
+        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.EditToolStripMenuItem.Text = "Edit"
         '
         'UndoToolStripMenuItem
         '
@@ -208,12 +208,12 @@ Partial Class Sticky_Notes
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(131, 6)
         '
-        'CutToolStripMenuItem1
+        'CutToolStripMenuItem
         '
-        Me.CutToolStripMenuItem1.Image = CType(resources.GetObject("CutToolStripMenuItem1.Image"), System.Drawing.Image)
-        Me.CutToolStripMenuItem1.Name = "CutToolStripMenuItem1"
-        Me.CutToolStripMenuItem1.Size = New System.Drawing.Size(134, 22)
-        Me.CutToolStripMenuItem1.Text = "Cut "
+        Me.CutToolStripMenuItem.Image = CType(resources.GetObject("CutToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.CutToolStripMenuItem.Name = "CutToolStripMenuItem"
+        Me.CutToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.CutToolStripMenuItem.Text = "Cut "
         '
         'CopyToolStripMenuItem
         '
@@ -379,11 +379,11 @@ Partial Class Sticky_Notes
     Friend WithEvents NewNoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitNoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents CutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -101,7 +101,7 @@ Public Class Sticky_Notes
         StickyRichText.Redo()
     End Sub
 
-    Private Sub CutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem1.Click
+    Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
         StickyRichText.Cut()
     End Sub
 

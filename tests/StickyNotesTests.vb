@@ -83,7 +83,7 @@ Public Class StickyNotesTests
         note.CopyToolStripMenuItem.PerformClick()
         Assert.Equal("abc", Clipboard.GetText())
         text.Select(0, 2)
-        note.CutToolStripMenuItem1.PerformClick()
+        note.CutToolStripMenuItem.PerformClick()
         Assert.Equal("c", text.Text)
         note.UndoToolStripMenuItem.PerformClick()
         Assert.Equal("abc", text.Text)
