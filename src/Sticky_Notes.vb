@@ -10,7 +10,7 @@ Public Class Sticky_Notes
     ''' <summary>
     ''' Dragging only happens while this is False.
     ''' </summary>
-    Dim saved As Boolean = False
+    Dim locked As Boolean = False
 
 
     ''' <summary>
@@ -20,7 +20,7 @@ Public Class Sticky_Notes
     ''' the window shifts by 4,2, and pt becomes (10,5) again.
     ''' </summary>
     Private Sub ToolStrip1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStrip1.MouseMove
-        If saved = False Then
+        If locked = False Then
             Dim p As Size = New Size((e.X - pt.X), (e.Y - pt.Y))
             If (e.Button <> Windows.Forms.MouseButtons.Left) Then
                 pt = e.Location
@@ -238,7 +238,7 @@ Public Class Sticky_Notes
     ''' Keep the two handlers in step, since they share pt.
     ''' </summary>
     Private Sub ToolStripLabel1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripLabel1.MouseMove
-        If saved = False Then
+        If locked = False Then
             Dim p As Size = New Size((e.X - pt.X), (e.Y - pt.Y))
             If (e.Button <> Windows.Forms.MouseButtons.Left) Then
                 pt = e.Location
