@@ -135,7 +135,7 @@ Public Class Sticky_Notes
 
     Private Sub ChangeFontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontToolStripMenuItem.Click
         If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            StickyRichText.Font = FontDialog1.Font
+            StickyRichText.Font = New Font(FontDialog1.Font, FontDialog1.Font.Style)
         End If
 
     End Sub

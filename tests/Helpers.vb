@@ -52,7 +52,7 @@ Friend Module Helpers
                End Sub
     End Function
 
-    Private Function AllControls(ByVal parent As Control) As List(Of Control)
+    Friend Function AllControls(ByVal parent As Control) As List(Of Control)
         Dim all As New List(Of Control)
         For Each c As Control In parent.Controls
             all.Add(c)

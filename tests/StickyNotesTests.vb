@@ -113,6 +113,13 @@ Public Class StickyNotesTests
         note.FontDialog1.Font = font
         Answer(AddressOf note.ChangeFontToolStripMenuItem.PerformClick, Result(DialogResult.OK))
         Assert.Equal(font, note.StickyRichText.Font)
+        Answer(AddressOf note.ChangeFontToolStripMenuItem.PerformClick, Sub(f)
+                                                                            Dim fonts As ListBox = AllControls(f).OfType(Of ListBox)().First(Function(l) l.Items.Cast(Of Object)().Any(Function(i) i.ToString() = font.Name))
+                                                                            fonts.SelectedIndex = (fonts.SelectedIndex + 1) Mod fonts.Items.Count
+                                                                            f.DialogResult = DialogResult.Cancel
+                                                                        End Sub)
+        Assert.Equal(font, note.StickyRichText.Font)
+        Assert.NotEqual(Size.Empty, TextRenderer.MeasureText("call bank", note.StickyRichText.Font))
         note.ColorDialog1.Color = Color.Green
         Answer(AddressOf note.ChangeFontColorToolStripMenuItem.PerformClick, Result(DialogResult.OK))
         Assert.Equal(Color.Green, note.StickyRichText.ForeColor)
