@@ -49,5 +49,14 @@ Public Class Form1Tests
             main.StickCheckBox3.Checked = value
             Assert.Equal(value, Global.WindowsApplication1.My.MySettings.Default.StickNotesTopMost)
         Next
+        ' Every value, the defaults as well, is kept by the exit's save for the next start.
+        Dim settings As Global.WindowsApplication1.My.MySettings = Global.WindowsApplication1.My.MySettings.Default
+        Dim kept As Dictionary(Of String, Object) = settings.PropertyValues.Cast(Of Configuration.SettingsPropertyValue)().ToDictionary(Function(v) v.Name, Function(v) v.PropertyValue)
+        GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Global.WindowsApplication1.My.MyProject.Application, Nothing)
+        settings.Save()
+        Dim nextStart As New Global.WindowsApplication1.My.MySettings()
+        For Each name As String In kept.Keys
+            Assert.Equal(kept(name), nextStart(name))
+        Next
     End Sub
 End Class
